@@ -124,11 +124,11 @@ Public Class MainForm
 
         If radioRename1.Checked = True Then
             'フォルダを作成して保存
-            dir = dir & "\" & textRenameFolder.Text
+            dir = System.IO.Path.Combine(dir, textRenameFolder.Text)
             If System.IO.Directory.Exists(dir) = False Then
                 System.IO.Directory.CreateDirectory(dir)
             End If
-            Return dir & "\" & name & ".jpg"
+            Return System.IO.Path.Combine(dir, name & ".jpg")
         Else
             'テキストを付加
             If comboRenamePosition.SelectedIndex = 1 Then
@@ -137,7 +137,7 @@ Public Class MainForm
                 name = textRenameText.Text & name
             End If
 
-            Return dir & "\" & name & ".jpg"
+            Return System.IO.Path.Combine(dir, name & ".jpg")
         End If
     End Function
 

@@ -127,4 +127,14 @@ Namespace My
             End Set
         End Property
     End Class
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>  _
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.EasyResize.My.MySettings
+            Get
+                Return Global.EasyResize.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace
