@@ -150,11 +150,13 @@ Public Class MainForm
         ' The comparison is case-insensitive. Other files get a message and are not counted.
         If fi.Extension.ToLower() = ".jpg" Or fi.Extension.ToLower() = ".jpeg" Or _
             fi.Extension.ToLower() = ".bmp" Or fi.Extension.ToLower() = ".gif" Or fi.Extension.ToLower() = ".png" Then
+            Dim g As System.Drawing.Graphics = Nothing
+            Dim img As System.Drawing.Image = Nothing
+            Dim imgOut As System.Drawing.Bitmap = Nothing
             Try
-                Dim g As System.Drawing.Graphics
                 ' The source stays open until img.Dispose, so the output path must differ from the
                 ' input path.
-                Dim img As System.Drawing.Image = System.Drawing.Image.FromFile(fi.FullName)
+                img = System.Drawing.Image.FromFile(fi.FullName)
 
                 'そのままの大きさを保持
                 Dim gazouW As Integer = img.Width
@@ -182,7 +184,7 @@ Public Class MainForm
                 End If
 
                 'Graphicsオブジェクトの作成
-                Dim imgOut As System.Drawing.Bitmap = New System.Drawing.Bitmap( _
+                imgOut = New System.Drawing.Bitmap( _
                     gazouW, gazouH)
                 g = System.Drawing.Graphics.FromImage(imgOut)
 
@@ -213,14 +215,15 @@ Public Class MainForm
 
                 imgOut.Save(getRenamedName(path), objImageCodecInfo, objEncoderParameters)
 
-                g.Dispose()
-                imgOut.Dispose()
-                img.Dispose()
-
             Catch ex As Exception
                 MessageBox.Show("画像変換時にエラーが発生しました。" & vbCrLf & path, "エラー", _
                     MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return False
+            Finally
+                ' Released on failure too, so that the source file is not held open.
+                If g IsNot Nothing Then g.Dispose()
+                If imgOut IsNot Nothing Then imgOut.Dispose()
+                If img IsNot Nothing Then img.Dispose()
             End Try
         Else
             MessageBox.Show("非対応のファイルフォーマットです。" & vbCrLf & path, "エラー", MessageBoxButtons.OK, MessageBoxIcon.Error)
