@@ -290,10 +290,10 @@ Public Class MainForm
     End Sub
 
     ''' <summary>
-    ''' This handler is wired to radioRename2. CheckedChanged also fires on the button being
-    ''' cleared, so only the newly checked one writes the setting.
+    ''' CheckedChanged also fires on the button being cleared, so only the newly checked one
+    ''' writes the setting.
     ''' </summary>
-    Private Sub radioRename1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radioRename2.CheckedChanged
+    Private Sub radioRename2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radioRename2.CheckedChanged
         If radioRename2.Checked = True Then
             labelSaveType.Text = CStr(1)
             textRenameFolder.Enabled = False
@@ -302,7 +302,7 @@ Public Class MainForm
         End If
     End Sub
 
-    Private Sub radioRename2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radioRename1.CheckedChanged
+    Private Sub radioRename1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radioRename1.CheckedChanged
         If radioRename1.Checked = True Then
             labelSaveType.Text = CStr(0)
             textRenameText.Enabled = False
