@@ -295,7 +295,7 @@ Public Class MainForm
     ''' </summary>
     Private Sub radioRename2_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radioRename2.CheckedChanged
         If radioRename2.Checked = True Then
-            labelSaveType.Text = CStr(1)
+            labelSaveType.Text = "1"
             textRenameFolder.Enabled = False
             textRenameText.Enabled = True
             comboRenamePosition.Enabled = True
@@ -304,7 +304,7 @@ Public Class MainForm
 
     Private Sub radioRename1_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles radioRename1.CheckedChanged
         If radioRename1.Checked = True Then
-            labelSaveType.Text = CStr(0)
+            labelSaveType.Text = "0"
             textRenameText.Enabled = False
             comboRenamePosition.Enabled = False
             textRenameFolder.Enabled = True
