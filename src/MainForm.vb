@@ -195,9 +195,6 @@ Public Class MainForm
                 'ImageCodecInfoを取得
                 Dim objImageCodecInfo As System.Drawing.Imaging.ImageCodecInfo = _
                     GetEncoderInfo("image/jpeg")
-                'Encoderオブジェクトを作成
-                Dim objEncoder As System.Drawing.Imaging.Encoder
-                objEncoder = System.Drawing.Imaging.Encoder.Quality
                 'EncoderParametersオブジェクトを作成
                 Dim objEncoderParameters As _
                     System.Drawing.Imaging.EncoderParameters
@@ -209,8 +206,6 @@ Public Class MainForm
                 objEncoderParam = New System.Drawing.Imaging.EncoderParameter( _
                     System.Drawing.Imaging.Encoder.Quality, CLng(getConvertQuality()))
                 'EncoderParametersにセット
-                objEncoderParameters = New _
-                    System.Drawing.Imaging.EncoderParameters(1)
                 objEncoderParameters.Param(0) = objEncoderParam
 
                 imgOut.Save(getRenamedName(path), objImageCodecInfo, objEncoderParameters)
