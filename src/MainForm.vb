@@ -15,12 +15,12 @@ Public Class MainForm
         ' Index 0 is the program's own path, so only later arguments are files.
         If cmds.Length > 1 Then
 
-            Dim max As Integer = 0
+            Dim number As Integer = 0
             ' Each file is converted with the saved settings. End then stops the process, so a
             ' command-line run never waits for drops.
             For i As Integer = 1 To cmds.Length - 1
                 If convertFile(cmds(i)) Then
-                    max += 1
+                    number += 1
                 End If
             Next
 
